@@ -1,0 +1,6 @@
+Partial Class CadatabaseDataSet1
+    Partial Class FOODCADataTable
+
+    End Class
+
+End Class
