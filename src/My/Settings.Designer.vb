@@ -53,7 +53,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Profile.mdb")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/Profile.db")>  _
         Public ReadOnly Property ProfileConnectionString() As String
             Get
                 Return CType(Me("ProfileConnectionString"),String)
@@ -63,7 +63,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Cadatabase.mdb")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/Cadatabase.db")>  _
         Public ReadOnly Property CadatabaseConnectionString1() As String
             Get
                 Return CType(Me("CadatabaseConnectionString1"),String)
@@ -73,7 +73,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Foods.mdb")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/Foods.db")>  _
         Public ReadOnly Property FoodsConnectionString() As String
             Get
                 Return CType(Me("FoodsConnectionString"),String)
@@ -103,7 +103,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\mysystem.mdb")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/mysystem.db")>  _
         Public ReadOnly Property mysystemConnectionString() As String
             Get
                 Return CType(Me("mysystemConnectionString"),String)
@@ -113,7 +113,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\IsorNo.mdb")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/IsorNo.db")>  _
         Public ReadOnly Property IsorNoConnectionString() As String
             Get
                 Return CType(Me("IsorNoConnectionString"),String)
@@ -123,7 +123,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\FaiCa.mdb")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/FaiCa.db")>  _
         Public ReadOnly Property FaiCaConnectionString() As String
             Get
                 Return CType(Me("FaiCaConnectionString"),String)
