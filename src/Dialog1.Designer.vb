@@ -259,6 +259,7 @@ Partial Class Dialog1
         'MssystemDataGridView
         '
         Me.MssystemDataGridView.AutoGenerateColumns = False
+        Me.MssystemDataGridView.AllowUserToAddRows = False
         Me.MssystemDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MssystemDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4})
         Me.MssystemDataGridView.DataSource = Me.MssystemBindingSource

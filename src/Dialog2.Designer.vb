@@ -239,6 +239,7 @@ Partial Class Dialog2
         '
         Me.Tab1DataGridView.AutoGenerateColumns = False
         Me.Tab1DataGridView.BackgroundColor = System.Drawing.Color.SeaShell
+        Me.Tab1DataGridView.AllowUserToAddRows = False
         Me.Tab1DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Tab1DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5})
         Me.Tab1DataGridView.DataSource = Me.Tab1BindingSource

@@ -258,6 +258,7 @@ Partial Class Form2
         '
         Me.FOODCADataGridView.AutoGenerateColumns = False
         Me.FOODCADataGridView.BackgroundColor = System.Drawing.Color.SeaShell
+        Me.FOODCADataGridView.AllowUserToAddRows = False
         Me.FOODCADataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.FOODCADataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6})
         Me.FOODCADataGridView.DataSource = Me.FOODCABindingSource

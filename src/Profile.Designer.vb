@@ -223,6 +223,7 @@ Partial Class Profile
         '
         Me.ProfileDataGridView.AutoGenerateColumns = False
         Me.ProfileDataGridView.BackgroundColor = System.Drawing.Color.SeaShell
+        Me.ProfileDataGridView.AllowUserToAddRows = False
         Me.ProfileDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.ProfileDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6})
         Me.ProfileDataGridView.DataSource = Me.ProfileBindingSource

@@ -1126,6 +1126,7 @@ Partial Class f1
         Me.FoodsDataGridView.AutoGenerateColumns = False
         Me.FoodsDataGridView.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.FoodsDataGridView.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.FoodsDataGridView.AllowUserToAddRows = False
         Me.FoodsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.FoodsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5})
         Me.FoodsDataGridView.DataSource = Me.FoodsBindingSource
@@ -1209,6 +1210,7 @@ Partial Class f1
         'MssystemDataGridView
         '
         Me.MssystemDataGridView.AutoGenerateColumns = False
+        Me.MssystemDataGridView.AllowUserToAddRows = False
         Me.MssystemDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MssystemDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9})
         Me.MssystemDataGridView.DataSource = Me.MssystemBindingSource
@@ -1221,6 +1223,7 @@ Partial Class f1
         'Num1DataGridView
         '
         Me.Num1DataGridView.AutoGenerateColumns = False
+        Me.Num1DataGridView.AllowUserToAddRows = False
         Me.Num1DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Num1DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11})
         Me.Num1DataGridView.DataSource = Me.Num1BindingSource

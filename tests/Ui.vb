@@ -31,16 +31,36 @@ Public MustInherit Class UiTest
 
     ''' <summary>Brings a window to the front as the user does, and waits for the window manager.</summary>
     Protected Shared Sub Activate(ByVal form As Form)
+        Dim activated As Boolean
+        Dim handler As EventHandler = Sub() activated = True
+        AddHandler form.Activated, handler
         form.Activate()
-        Dim limit As Date = Now.AddSeconds(5)
+        Dim limit As Date = Now.AddSeconds(3)
         Do
             Application.DoEvents()
-        Loop Until Form.ActiveForm Is form OrElse Now > limit
+        Loop Until activated OrElse Now > limit
+        RemoveHandler form.Activated, handler
     End Sub
 
-    ''' <summary>Selects the row of the chart (Form2) whose food is named.</summary>
+    ''' <summary>Types into a box bound to a row and leaves it, which writes the text into the row.</summary>
+    Protected Shared Sub Type(ByVal box As TextBox, ByVal text As String)
+        box.Text = text
+        box.DataBindings("Text").WriteValue()
+    End Sub
+
+    ''' <summary>Selects the row of a window's list whose column holds the value.</summary>
+    Protected Shared Sub SelectRow(ByVal rows As BindingSource, ByVal column As String, ByVal value As String)
+        For position = rows.Count - 1 To 0 Step -1
+            If rows(position)(column).ToString() = value Then
+                rows.Position = position
+                Return
+            End If
+        Next
+        Throw New ArgumentException(value & " is not listed")
+    End Sub
+
     Protected Sub ChooseFood(ByVal foodname As String)
-        Forms.Form2.FOODCABindingSource.Position = Forms.Form2.FOODCABindingSource.Find("foodname", foodname)
+        SelectRow(Forms.Form2.FOODCABindingSource, "foodname", foodname)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
