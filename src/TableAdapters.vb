@@ -33,8 +33,11 @@ Public MustInherit Class SqliteTableAdapter
             adapter.DeleteCommand = builder.GetDeleteCommand()
             adapter.InsertCommand = builder.GetInsertCommand()
             ' The database assigns the ID; the saved row takes it back in place of its negative one.
-            adapter.InsertCommand.CommandText &= "; SELECT last_insert_rowid() AS ID"
-            adapter.InsertCommand.UpdatedRowSource = UpdateRowSource.FirstReturnedRecord
+            AddHandler adapter.RowUpdated, Sub(sender, e)
+                                               If e.StatementType = StatementType.Insert Then
+                                                   e.Row("ID") = New SqliteCommand("SELECT last_insert_rowid()", e.Command.Connection).ExecuteScalar()
+                                               End If
+                                           End Sub
             Return adapter.Update(rows)
         End Using
     End Function

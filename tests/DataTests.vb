@@ -12,6 +12,7 @@ Public Class DataTests
         Assert.True(added.ID < 0)
 
         Assert.Equal(1, manager.UpdateAll(data))
+        Assert.True(added.ID > 0, "saved under " & added.ID)
 
         adapter.Fill(data.FOODCA)
         Assert.Equal(before + 1, data.FOODCA.Count)
