@@ -59,6 +59,11 @@ Public MustInherit Class UiTest
         Throw New ArgumentException(value & " is not listed")
     End Sub
 
+    Protected Sub OpenCalorieMeter()
+        Forms.f1.Show()
+        Click(Forms.f1.L1)
+    End Sub
+
     Protected Sub ChooseFood(ByVal foodname As String)
         SelectRow(Forms.Form2.FOODCABindingSource, "foodname", foodname)
     End Sub
