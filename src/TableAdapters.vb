@@ -49,14 +49,14 @@ End Class
 
 ''' <summary>
 ''' What the six table adapter managers share: UpdateAll saves the changes of the one table of
-''' the dataset that the manager's adapter serves, in the order that UpdateOrder names.
+''' the dataset that the manager's adapter serves: its inserts, updates and deletes, the one order
+''' that the designers set.
 ''' </summary>
 Public MustInherit Class SqliteTableAdapterManager
     Inherits System.ComponentModel.Component
 
     Public Enum UpdateOrderOption
         InsertUpdateDelete = 0
-        UpdateInsertDelete = 1
     End Enum
 
     Public Property UpdateOrder As UpdateOrderOption
@@ -68,7 +68,6 @@ Public MustInherit Class SqliteTableAdapterManager
     Public Function UpdateAll(ByVal dataSet As DataSet) As Integer
         Dim table As DataTable = dataSet.Tables(Adapter.TableName)
         Dim order() As DataViewRowState = {DataViewRowState.Added, DataViewRowState.ModifiedCurrent, DataViewRowState.Deleted}
-        If UpdateOrder = UpdateOrderOption.UpdateInsertDelete Then order = {DataViewRowState.ModifiedCurrent, DataViewRowState.Added, DataViewRowState.Deleted}
         Return Adapter.Update(order.SelectMany(Function(state) table.Select("", "", state)).ToArray())
     End Function
 End Class
