@@ -81,6 +81,22 @@ Public Class MeterTests
     End Sub
 
     <Fact>
+    Public Sub TheSavedListIsLoadedAtStartWithItsCalories()
+        Dim list As New FoodsDataSet1()
+        Dim adapter As New FoodsDataSet1TableAdapters.FoodsTableAdapter()
+        adapter.Fill(list.Foods)
+        For Each row As DataRow In list.Foods.Select()
+            row.Delete()
+        Next
+        list.Foods.Rows.Add(Nothing, "Rice, cooked", 100, "gr", 130, 200)
+        list.Foods.Rows.Add(Nothing, "Chicken breast, cooked", 100, "gr", 165, 150)
+        adapter.Update(list.Foods)
+        Main.Show()
+        Assert.Equal("2", Main.Label10.Text)
+        Assert.Equal("507.5", Main.TextBox2.Text)
+    End Sub
+
+    <Fact>
     Public Sub WrongInputShowsTheWarningPanelAndAddsNothing()
         OpenCalorieMeter()
         For Each materials In {"0", "two"}
