@@ -136,19 +136,31 @@ Public Class WindowTests
         Press(profile.BindingNavigatorAddNewItem)
         Press(profile.BindingNavigatorMoveLastItem)
         Type(profile.Full_NameTextBox, "Test Ann")
-        Type(profile.HeightTextBox, "1.6")
+        Type(profile.HeightTextBox, "1.8")
         Type(profile.WeightTextBox, "55")
         Press(profile.ProfileBindingNavigatorSaveItem)
         Press(profile.Button1)
 
         Assert.True(profile.IsDisposed)
         Assert.Equal("Test Ann", Forms.f1.Label40.Text)
-        Assert.Equal("1.6", Forms.f1.Label41.Text)
+        Assert.Equal("1.8", Forms.f1.Label41.Text)
         Assert.Equal("55", Forms.f1.Label42.Text)
         Assert.Equal(Color.Green, Forms.f1.Label42.ForeColor)
         Dim saved As New ProfileDataSet()
         Call New ProfileDataSetTableAdapters.profileTableAdapter().Fill(saved.profile)
         Assert.Equal(55.0, saved.profile.Last(Function(row) row.Full_Name = "Test Ann").weight)
+
+        ' Read back by a fresh Fill, the height is as saved, and the row is saved again with an edit.
+        Press(Forms.f1.Button1)
+        profile = Forms.Profile
+        SelectRow(profile.ProfileBindingSource, "Full Name", "Test Ann")
+        Assert.Equal("1.8", profile.HeightTextBox.Text)
+        profile.ProfileBindingSource.Current("age") = 41
+        Press(profile.ProfileBindingNavigatorSaveItem)
+        saved.Clear()
+        Call New ProfileDataSetTableAdapters.profileTableAdapter().Fill(saved.profile)
+        Dim ann = saved.profile.Last(Function(row) row.Full_Name = "Test Ann")
+        Assert.Equal({1.8, 41.0}, {ann.Height, ann.age})
     End Sub
 
     <Fact>
