@@ -1,7 +1,8 @@
 Imports System.IO
+Imports System.Reflection
 Imports Mono.Unix.Native
 
-''' <summary>The left menu and the home screen of f1: About us and the maker's pages.</summary>
+''' <summary>The left menu and the home screen of f1: About us, Help and the maker's pages.</summary>
 Public Class MenuTests
     Inherits UiTest
 
@@ -18,6 +19,29 @@ Public Class MenuTests
         Click(Forms.f1.L6)
         Click(Forms.f1.L1)
         Assert.False(Forms.f1.Label1.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub HelpShowsTheThreeStepsInAMessageBox()
+        Forms.f1.Show()
+        For Each opener As Control In {Forms.f1.l3, Forms.f1.p5}
+            ' The box is modal: a timer reads it while it is shown, then closes it.
+            Dim message As String = Nothing
+            Using reader As New Timer() With {.Interval = 100}
+                AddHandler reader.Tick, Sub()
+                                            Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(form) form.Modal)
+                                            If box Is Nothing Then Return
+                                            reader.Stop()
+                                            message = box.Text & ": " & box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
+                                            box.Close()
+                                        End Sub
+                reader.Start()
+                Click(opener)
+            End Using
+            Assert.StartsWith("Help: Step 1", message)
+            Assert.Contains("Step 2", message)
+            Assert.Contains("Step 3", message)
+        Next
     End Sub
 
     ''' <summary>What the browser stand-in (stubs/xdg-open, put first on PATH) prints while the action runs.</summary>
