@@ -16,6 +16,12 @@ Public Class WindowTests
         Return data.Tab1
     End Function
 
+    Private Shared Function Profiles() As ProfileDataSet.profileDataTable
+        Dim data As New ProfileDataSet()
+        Call New ProfileDataSetTableAdapters.profileTableAdapter().Fill(data.profile)
+        Return data.profile
+    End Function
+
     Friend Shared Function Limits() As DataRow
         Dim data As New mysystemDataSet()
         Call New mysystemDataSetTableAdapters.mssystemTableAdapter().Fill(data.mssystem)
@@ -146,9 +152,7 @@ Public Class WindowTests
         Assert.Equal("1.8", Forms.f1.Label41.Text)
         Assert.Equal("55", Forms.f1.Label42.Text)
         Assert.Equal(Color.Green, Forms.f1.Label42.ForeColor)
-        Dim saved As New ProfileDataSet()
-        Call New ProfileDataSetTableAdapters.profileTableAdapter().Fill(saved.profile)
-        Assert.Equal(55.0, saved.profile.Last(Function(row) row.Full_Name = "Test Ann").weight)
+        Assert.Equal(55.0, Profiles().Last(Function(row) row.Full_Name = "Test Ann").weight)
 
         ' Read back by a fresh Fill, the height is as saved, and the row is saved again with an edit.
         Press(Forms.f1.Button1)
@@ -157,9 +161,7 @@ Public Class WindowTests
         Assert.Equal("1.8", profile.HeightTextBox.Text)
         profile.ProfileBindingSource.Current("age") = 41
         Press(profile.ProfileBindingNavigatorSaveItem)
-        saved.Clear()
-        Call New ProfileDataSetTableAdapters.profileTableAdapter().Fill(saved.profile)
-        Dim ann = saved.profile.Last(Function(row) row.Full_Name = "Test Ann")
+        Dim ann = Profiles().Last(Function(row) row.Full_Name = "Test Ann")
         Assert.Equal({1.8, 41.0}, {ann.Height, ann.age})
     End Sub
 
