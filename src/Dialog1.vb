@@ -18,6 +18,9 @@ Public Class Dialog1
                 MysystemDataSet.mssystem.Rows(0).Item("muxcal") = 735
                 MysystemDataSet.mssystem.Rows(0).Item("defy") = 0
                 Call MssystemBindingNavigatorSaveItem.PerformClick()
+            Else
+                MsgBox("Type a number as the minimum and as the maximum calorie.", MsgBoxStyle.Exclamation)
+                Exit Sub
             End If
             Call f1.MssystemTableAdapter.Update(f1.MysystemDataSet.mssystem)
             Me.Close()

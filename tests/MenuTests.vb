@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports Mono.Unix.Native
 
 ''' <summary>The left menu and the home screen of f1: About us, Help and the maker's pages.</summary>
@@ -25,19 +24,7 @@ Public Class MenuTests
     Public Sub HelpShowsTheThreeStepsInAMessageBox()
         Forms.f1.Show()
         For Each opener As Control In {Forms.f1.l3, Forms.f1.p5}
-            ' The box is modal: a timer reads it while it is shown, then closes it.
-            Dim message As String = Nothing
-            Using reader As New Timer() With {.Interval = 100}
-                AddHandler reader.Tick, Sub()
-                                            Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(form) form.Modal)
-                                            If box Is Nothing Then Return
-                                            reader.Stop()
-                                            message = box.Text & ": " & box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
-                                            box.Close()
-                                        End Sub
-                reader.Start()
-                Click(opener)
-            End Using
+            Dim message As String = MessageShownBy(Sub() Click(opener))
             Assert.StartsWith("Help: Step 1", message)
             Assert.Contains("Step 2", message)
             Assert.Contains("Step 3", message)

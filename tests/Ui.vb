@@ -29,6 +29,24 @@ Public MustInherit Class UiTest
         Application.DoEvents()
     End Sub
 
+    ''' <summary>The title and text of the message box that the action shows, which is closed; Nothing if none.</summary>
+    Protected Shared Function MessageShownBy(ByVal action As Action) As String
+        ' The box is modal: a timer reads it while it is shown, then closes it.
+        Dim message As String = Nothing
+        Using reader As New Timer() With {.Interval = 100}
+            AddHandler reader.Tick, Sub()
+                                        Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(form) form.Modal)
+                                        If box Is Nothing Then Return
+                                        reader.Stop()
+                                        message = box.Text & ": " & box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
+                                        box.Close()
+                                    End Sub
+            reader.Start()
+            action()
+        End Using
+        Return message
+    End Function
+
     ''' <summary>Brings a window to the front as the user does, and waits for the window manager.</summary>
     Protected Shared Sub Activate(ByVal form As Form)
         Dim activated As Boolean

@@ -179,14 +179,15 @@ Public Class WindowTests
         Assert.True(dialog1.IsDisposed)
         Assert.Equal("200 900 1", SavedLimits())
 
-        ' Custom values that are not numbers save nothing.
+        ' Custom values that are not numbers save nothing: a message says so and the dialog stays.
         Press(Forms.f1.Button4)
         dialog1 = Forms.Dialog1
         Activate(dialog1)
         Assert.Equal("900", dialog1.TextBox2.Text)
         dialog1.RadioButton2.Checked = True
         dialog1.TextBox1.Text = "low"
-        Press(dialog1.Button1)
+        Assert.Contains("number", MessageShownBy(Sub() Press(dialog1.Button1)))
+        Assert.False(dialog1.IsDisposed)
         Assert.Equal("200 900 1", SavedLimits())
 
         Press(Forms.f1.Button4)
