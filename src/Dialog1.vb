@@ -7,7 +7,7 @@ Public Class Dialog1
         Try
             If RadioButton2.Checked And IsNumeric(TextBox1.Text) And IsNumeric(TextBox2.Text) Then
                 ' Row 0 is the only row read or written; an empty table throws here, the catch
-                ' swallows it, and the dialog stays open.
+                ' shows it, and the dialog stays open.
                 MysystemDataSet.mssystem.Rows(0).Item("mincal") = TextBox1.Text
                 MysystemDataSet.mssystem.Rows(0).Item("muxcal") = TextBox2.Text
                 ' defy records which choice was made: 1 for custom, 0 for the 105 to 735 default.
@@ -25,6 +25,7 @@ Public Class Dialog1
             Call f1.MssystemTableAdapter.Update(f1.MysystemDataSet.mssystem)
             Me.Close()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
