@@ -40,15 +40,15 @@ Public Class Dialog1
     End Sub
 
     ''' <summary>
-    ''' This runs on every activation, so the boxes are refilled from the dataset each time.
+    ''' This runs once, when the dialog is first shown, so what the user types stays in the boxes.
     ''' </summary>
-    Private Sub Dialog1_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub Dialog1_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         TextBox1.Text = Me.MysystemDataSet.mssystem.Rows(0).Item("mincal")
         TextBox2.Text = Me.MysystemDataSet.mssystem.Rows(0).Item("muxcal")
     End Sub
 
     Private Sub Dialog1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' This fill must happen before Activated reads row 0.
+        ' This fill must happen before Shown reads row 0.
         Me.MssystemTableAdapter.Fill(Me.MysystemDataSet.mssystem)
 
     End Sub
