@@ -190,9 +190,7 @@ Public Class WindowTests
         Assert.False(dialog1.IsDisposed)
         Assert.Equal("200 900 1", SavedLimits())
 
-        Press(Forms.f1.Button4)
-        dialog1 = Forms.Dialog1
-        Activate(dialog1)
+        ' The dialog still open, Default Values saves the defaults.
         dialog1.RadioButton1.Checked = True
         Press(dialog1.Button1)
         Assert.Equal("105 735 0", SavedLimits())
