@@ -35,8 +35,8 @@ Public Class Dialog2
             ' selected in the grid.
             f1.TextBox12.Text = Food_nameTextBox.Text 'give food name to the designated textbox for client reference
             f1.la3.Text = Numeric_UnitTextBox.Text 'give the numeric unit value to its correspondent label for calculations
-            f1.Label59.Text = UnitTextBox.Text
-            f1.Label59.Visible = True
+            f1.UnitTextBox.Text = UnitTextBox.Text
+            f1.UnitTextBox.Visible = True
             f1.Label51.Text = CaloriesTextBox.Text 'give the calorie amount of one numeric unit to its designated label
             f1.t1.Text = 0  'Set the value of the main form's displaying textbox "t1" to zero
 

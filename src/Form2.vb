@@ -33,8 +33,8 @@ Public Class Form2
 
             f1.TextBox12.Text = FoodnameTextBox.Text
             f1.la3.Text = UnitTextBox.Text
-            f1.Label59.Text = Unit_suffixTextBox.Text
-            f1.Label59.Visible = True
+            f1.UnitTextBox.Text = Unit_suffixTextBox.Text
+            f1.UnitTextBox.Visible = True
             f1.Label51.Text = CalorieTextBox.Text
             f1.t1.Text = 100
             ' Hide keeps this form and its loaded rows for the next showing.

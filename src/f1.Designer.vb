@@ -110,7 +110,7 @@ Partial Class f1
         Me.Button4 = New System.Windows.Forms.Button
         Me.t1 = New System.Windows.Forms.TextBox
         Me.Label13 = New System.Windows.Forms.Label
-        Me.Label59 = New System.Windows.Forms.TextBox
+        Me.UnitTextBox = New System.Windows.Forms.TextBox
         Me.MssystemDataGridView = New System.Windows.Forms.DataGridView
         Me.Num1DataGridView = New System.Windows.Forms.DataGridView
         Me.Label49 = New System.Windows.Forms.Label
@@ -1199,13 +1199,13 @@ Partial Class f1
         Me.Label13.Text = "Please Use Integers" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "In How much text box"
         Me.Label13.Visible = False
         '
-        'Label59
+        'UnitTextBox
         '
-        Me.Label59.Location = New System.Drawing.Point(268, 177)
-        Me.Label59.Name = "Label59"
-        Me.Label59.Size = New System.Drawing.Size(59, 20)
-        Me.Label59.TabIndex = 221
-        Me.Label59.Visible = False
+        Me.UnitTextBox.Location = New System.Drawing.Point(268, 177)
+        Me.UnitTextBox.Name = "UnitTextBox"
+        Me.UnitTextBox.Size = New System.Drawing.Size(59, 20)
+        Me.UnitTextBox.TabIndex = 221
+        Me.UnitTextBox.Visible = False
         '
         'MssystemDataGridView
         '
@@ -1613,7 +1613,7 @@ Partial Class f1
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(810, 579)
         Me.Controls.Add(Me.PictureBox13)
-        Me.Controls.Add(Me.Label59)
+        Me.Controls.Add(Me.UnitTextBox)
         Me.Controls.Add(Me.Label13)
         Me.Controls.Add(Me.t1)
         Me.Controls.Add(Me.Button4)
@@ -1848,7 +1848,7 @@ Partial Class f1
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents t1 As System.Windows.Forms.TextBox
     Friend WithEvents Label13 As System.Windows.Forms.Label
-    Friend WithEvents Label59 As System.Windows.Forms.TextBox
+    Friend WithEvents UnitTextBox As System.Windows.Forms.TextBox
     Friend WithEvents MssystemDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents Num1DataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents Label49 As System.Windows.Forms.Label

@@ -79,7 +79,7 @@ Public Class f1
         Next
         Me.TableAdapterManager.UpdateAll(Me.FoodsDataSet1)
         Call ShowMaterials()
-        SetVisible(True, TextBox12, b1, la2, la3, Label59, la4, t1, Label28, Label9, Label10, Button2, Button3, FoodsDataGridView, Label11, TextBox2)
+        SetVisible(True, TextBox12, b1, la2, la3, UnitTextBox, la4, t1, Label28, Label9, Label10, Button2, Button3, FoodsDataGridView, Label11, TextBox2)
         b1.Enabled = True
         Button2.Enabled = True
         Button3.Enabled = True
@@ -96,7 +96,7 @@ Public Class f1
             Dim material As DataRow = FoodsDataSet1.Foods.NewRow()
             material("FoodName") = TextBox12.Text
             material("Calorie Numeric Unit") = la3.Text
-            material("Calorie Unit") = Label59.Text
+            material("Calorie Unit") = UnitTextBox.Text
             material("Calorie") = Label51.Text
             material("How much") = howMuch
             FoodsDataSet1.Foods.Rows.Add(material)

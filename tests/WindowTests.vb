@@ -81,7 +81,7 @@ Public Class WindowTests
         Assert.False(form2.Visible)
         Assert.Equal("Rice, cooked", Forms.f1.TextBox12.Text)
         Assert.Equal("100", Forms.f1.la3.Text)
-        Assert.Equal("gr", Forms.f1.Label59.Text)
+        Assert.Equal("gr", Forms.f1.UnitTextBox.Text)
         Assert.Equal("130", Forms.f1.Label51.Text)
         Assert.Equal("100", Forms.f1.t1.Text)
 
@@ -126,7 +126,7 @@ Public Class WindowTests
         Press(dialog2.Button1)
         Assert.Equal("Banana", Forms.f1.TextBox12.Text)
         Assert.Equal("100", Forms.f1.la3.Text)
-        Assert.Equal("gr", Forms.f1.Label59.Text)
+        Assert.Equal("gr", Forms.f1.UnitTextBox.Text)
         Assert.Equal("90", Forms.f1.Label51.Text)
         Assert.Equal("0", Forms.f1.t1.Text)
         Assert.True(dialog2.IsDisposed)
