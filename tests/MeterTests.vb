@@ -24,7 +24,7 @@ Public Class MeterTests
         Press(Main.Button2)
     End Sub
 
-    ''' <summary>Step 1 of the example: rice at 200 % and chicken at 150 % of their 100 gr.</summary>
+    ''' <summary>Step 1 with two foods of the chart: rice at 200 % and chicken at 150 % of their 100 gr.</summary>
     Private Sub StartWithRiceAndChicken(ByVal materials As String)
         OpenCalorieMeter()
         Main.TextBox9.Text = materials

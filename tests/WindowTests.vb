@@ -1,6 +1,6 @@
 Imports FoodsCaloriesMeter
 
-''' <summary>The windows that f1 opens, and their jobs, read back from the database files.</summary>
+''' <summary>The windows that f1 opens and what they save, read back from the database files.</summary>
 Public Class WindowTests
     Inherits UiTest
 
